@@ -1,6 +1,5 @@
 Imports System.Data
 Imports MelleLio.WsHelpDesk.Proxy
-Imports System.Text
 Imports Pelravia.Bank
 Imports Pelravia.UserControls
 
@@ -41,7 +40,6 @@ Partial Public Class LCInquiryDetails
 
     Private Sub LoadLcInquiryDeatils(ByVal LCId As String)
         Dim _dsLcInquiryDeatils As DataSet
-        Dim _sqlWhereText As New StringBuilder
         Dim _proxy As RequestClient
         Dim dr As DataRow
         Try
@@ -75,7 +73,6 @@ Partial Public Class LCInquiryDetails
 
     Private Sub LoadBgInquiryDeatils(ByVal BGId As String)
         Dim _dsBgInquiryDeatils As DataSet
-        Dim _sqlWhereText As New StringBuilder
         Dim _proxy As RequestClient
         Dim dr As DataRow
         Try
@@ -109,7 +106,6 @@ Partial Public Class LCInquiryDetails
 
     Private Sub LoadSgInquiryDeatils(ByVal SGId As String)
         Dim _dsSgInquiryDeatils As DataSet
-        Dim _sqlWhereText As New StringBuilder
         Dim _proxy As RequestClient
         Dim dr As DataRow
         Try
