@@ -58,12 +58,9 @@ Public Class lcinquirydetails_aspx
         Dim head As Global.System.Web.UI.HtmlControls.HtmlHead = New Global.System.Web.UI.HtmlControls.HtmlHead("head")
         Me.Head1 = head
         head.ID = "Head1"
-        Dim htmlTitle As Global.System.Web.UI.HtmlControls.HtmlTitle = Me.__BuildControl__control2()
-        Dim link As Global.System.Web.UI.HtmlControls.HtmlLink
         Dim parser As Global.System.Web.UI.IParserAccessor = head
-        parser.AddParsedSubObject(htmlTitle)
-        link = Me.__BuildControldynamicStyleSheet()
-        parser.AddParsedSubObject(link)
+        parser.AddParsedSubObject(Me.__BuildControl__control2())
+        parser.AddParsedSubObject(Me.__BuildControldynamicStyleSheet())
         Return head
     End Function
 
@@ -145,29 +142,21 @@ Public Class lcinquirydetails_aspx
         Dim view As Global.System.Web.UI.WebControls.View = New Global.System.Web.UI.WebControls.View()
         Me.uxViewLcEnquiryDetails = view
         view.ID = "uxViewLcEnquiryDetails"
-        Dim systemIdLabel, referenceNoLabel, issueDateLabel, expiryDateLabel, placeOfExpiryLabel, applicantNameLabel, applicantAddressLabel As Global.System.Web.UI.WebControls.Label
         Dim parser As Global.System.Web.UI.IParserAccessor = view
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(1022, 429, True))
-        systemIdLabel = Me.__BuildControluxSystemId()
-        parser.AddParsedSubObject(systemIdLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxSystemId())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(1506, 175, True))
-        referenceNoLabel = Me.__BuildControluxreferenceNO()
-        parser.AddParsedSubObject(referenceNoLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxreferenceNO())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(1738, 256, True))
-        issueDateLabel = Me.__BuildControluxIssueDate()
-        parser.AddParsedSubObject(issueDateLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxIssueDate())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(2050, 206, True))
-        expiryDateLabel = Me.__BuildControluxExpiryDate()
-        parser.AddParsedSubObject(expiryDateLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxExpiryDate())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(2312, 263, True))
-        placeOfExpiryLabel = Me.__BuildControluxPlaceOfExpiry()
-        parser.AddParsedSubObject(placeOfExpiryLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxPlaceOfExpiry())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(2635, 150, True))
-        applicantNameLabel = Me.__BuildControluxApplicantName()
-        parser.AddParsedSubObject(applicantNameLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxApplicantName())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(2844, 261, True))
-        applicantAddressLabel = Me.__BuildControluxApplicantAddress()
-        parser.AddParsedSubObject(applicantAddressLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxApplicantAddress())
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                        </table>" & vbCrLf & "                    </fieldset>" & vbCrLf & "                </td>" & vbCrLf & "            </tr>" & vbCrLf & "        </table>" & vbCrLf & "    "))
         Return view
     End Function
@@ -258,35 +247,25 @@ Public Class lcinquirydetails_aspx
         Dim view As Global.System.Web.UI.WebControls.View = New Global.System.Web.UI.WebControls.View()
         Me.uxViewSgEnquiryDetails = view
         view.ID = "uxViewSgEnquiryDetails"
-        Dim systemIdLabel, shipperNameLabel, shippingCompanyNameLabel, shipmentDateLabel, voyageFlightNoLabel, goodsAmountLabel, goodsCurrencyLabel, applicantNameLabel, applicantAddressLabel As Global.System.Web.UI.WebControls.Label
         Dim parser As Global.System.Web.UI.IParserAccessor = view
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(3447, 429, True))
-        systemIdLabel = Me.__BuildControluxSgSystemID()
-        parser.AddParsedSubObject(systemIdLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxSgSystemID())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(3933, 174, True))
-        shipperNameLabel = Me.__BuildControluxShipperName()
-        parser.AddParsedSubObject(shipperNameLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxShipperName())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(4164, 267, True))
-        shippingCompanyNameLabel = Me.__BuildControluxShippingCompanyName()
-        parser.AddParsedSubObject(shippingCompanyNameLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxShippingCompanyName())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(4497, 208, True))
-        shipmentDateLabel = Me.__BuildControluxShipmentDate()
-        parser.AddParsedSubObject(shipmentDateLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxShipmentDate())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(4763, 264, True))
-        voyageFlightNoLabel = Me.__BuildControluxVoyageFlightNo()
-        parser.AddParsedSubObject(voyageFlightNoLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxVoyageFlightNo())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(5088, 151, True))
-        goodsAmountLabel = Me.__BuildControluxGoodsAmount()
-        parser.AddParsedSubObject(goodsAmountLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxGoodsAmount())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(5296, 251, True))
-        goodsCurrencyLabel = Me.__BuildControluxGoodsCurrency()
-        parser.AddParsedSubObject(goodsCurrencyLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxGoodsCurrency())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(5607, 561, True))
-        applicantNameLabel = Me.__BuildControluxSgApplicantName()
-        parser.AddParsedSubObject(applicantNameLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxSgApplicantName())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(6230, 443, True))
-        applicantAddressLabel = Me.__BuildControluxSgApplicantAddress()
-        parser.AddParsedSubObject(applicantAddressLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxSgApplicantAddress())
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                        </table>" & vbCrLf & "                    </fieldset>" & vbCrLf & "                </td>" & vbCrLf & "            </tr>" & vbCrLf & "        </table>" & vbCrLf & "    "))
         Return view
     End Function
@@ -386,38 +365,27 @@ Public Class lcinquirydetails_aspx
         Dim view As Global.System.Web.UI.WebControls.View = New Global.System.Web.UI.WebControls.View()
         Me.uxViewBgEnquiryDetails = view
         view.ID = "uxViewBgEnquiryDetails"
-        Dim systemIdLabel, beneficiaryLabel, purposeLabel, bgNoLabel, guaranteeAmountLabel, currencyCodeLabel, sanctionDateLabel, expiryDateLabel, applicantNameLabel, applicantAddressLabel As Global.System.Web.UI.WebControls.Label
         Dim parser As Global.System.Web.UI.IParserAccessor = view
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(7012, 429, True))
-        systemIdLabel = Me.__BuildControluxBgSystemId()
-        parser.AddParsedSubObject(systemIdLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxBgSystemId())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(7498, 169, True))
-        purposeLabel = Me.__BuildControluxBgPurpose()
-        parser.AddParsedSubObject(purposeLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxBgPurpose())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(7722, 252, True))
-        bgNoLabel = Me.__BuildControluxBGNo()
-        parser.AddParsedSubObject(bgNoLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxBGNo())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8025, 211, True))
-        guaranteeAmountLabel = Me.__BuildControluxBgGuranteeAmount()
-        parser.AddParsedSubObject(guaranteeAmountLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxBgGuranteeAmount())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8298, 261, True))
-        currencyCodeLabel = Me.__BuildControluxBgCurrencyCode()
-        parser.AddParsedSubObject(currencyCodeLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxBgCurrencyCode())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8620, 152, True))
-        sanctionDateLabel = Me.__BuildControluxBgSanctionDate()
-        parser.AddParsedSubObject(sanctionDateLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxBgSanctionDate())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8832, 252, True))
-        expiryDateLabel = Me.__BuildControluxBgExpiryDate()
-        parser.AddParsedSubObject(expiryDateLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxBgExpiryDate())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(9143, 566, True))
-        applicantNameLabel = Me.__BuildControluxBgApplicantName()
-        parser.AddParsedSubObject(applicantNameLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxBgApplicantName())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(9771, 446, True))
-        applicantAddressLabel = Me.__BuildControluxBgApplicantAddress()
-        parser.AddParsedSubObject(applicantAddressLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxBgApplicantAddress())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(10282, 362, True))
-        beneficiaryLabel = Me.__BuildControluxBgBeneficiary()
-        parser.AddParsedSubObject(beneficiaryLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxBgBeneficiary())
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                        </table>" & vbCrLf & "                    </fieldset>" & vbCrLf & "                </td>" & vbCrLf & "            </tr>" & vbCrLf & "        </table>" & vbCrLf & "    "))
         Return view
     End Function
@@ -427,17 +395,13 @@ Public Class lcinquirydetails_aspx
         Dim multiView As Global.System.Web.UI.WebControls.MultiView = New Global.System.Web.UI.WebControls.MultiView()
         Me.uxMultiviewEnquiryDetails = multiView
         multiView.ID = "uxMultiviewEnquiryDetails"
-        Dim lcView, sgView, bgView As Global.System.Web.UI.WebControls.View
         Dim parser As Global.System.Web.UI.IParserAccessor = multiView
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "    "))
-        lcView = Me.__BuildControluxViewLcEnquiryDetails()
-        parser.AddParsedSubObject(lcView)
+        parser.AddParsedSubObject(Me.__BuildControluxViewLcEnquiryDetails())
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "    " & vbCrLf & "    " & vbCrLf & "     "))
-        sgView = Me.__BuildControluxViewSgEnquiryDetails()
-        parser.AddParsedSubObject(sgView)
+        parser.AddParsedSubObject(Me.__BuildControluxViewSgEnquiryDetails())
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "    " & vbCrLf & "     "))
-        bgView = Me.__BuildControluxViewBgEnquiryDetails()
-        parser.AddParsedSubObject(bgView)
+        parser.AddParsedSubObject(Me.__BuildControluxViewBgEnquiryDetails())
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "    "))
         Return multiView
     End Function
@@ -459,19 +423,13 @@ Public Class lcinquirydetails_aspx
         Dim htmlForm As Global.System.Web.UI.HtmlControls.HtmlForm = New Global.System.Web.UI.HtmlControls.HtmlForm()
         Me.form1 = htmlForm
         htmlForm.ID = "form1"
-        Dim titleLabel As Global.System.Web.UI.WebControls.Label
-        Dim multiView As Global.System.Web.UI.WebControls.MultiView
-        Dim backButton As Global.System.Web.UI.WebControls.Button
         Dim parser As Global.System.Web.UI.IParserAccessor = htmlForm
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "    <div class=""page_title"">" & vbCrLf & "    "))
-        titleLabel = Me.__BuildControluxTitle()
-        parser.AddParsedSubObject(titleLabel)
+        parser.AddParsedSubObject(Me.__BuildControluxTitle())
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "       </div>" & vbCrLf & "    <div>" & vbCrLf & "    "))
-        multiView = Me.__BuildControluxMultiviewEnquiryDetails()
-        parser.AddParsedSubObject(multiView)
+        parser.AddParsedSubObject(Me.__BuildControluxMultiviewEnquiryDetails())
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "   <div>" & vbCrLf & "    <table  cellpadding=""0"" cellspacing=""6"" width=""565"" >" & vbCrLf & "              " & vbCrLf & "                    <tr>" & vbCrLf & "                          <td align=""right"" style=""border-style :none"";>" & vbCrLf & "                          "))
-        backButton = Me.__BuildControluxBack()
-        parser.AddParsedSubObject(backButton)
+        parser.AddParsedSubObject(Me.__BuildControluxBack())
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                     </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                   " & vbCrLf & "     </table>" & vbCrLf & "      </div>        " & vbCrLf & "    " & vbCrLf & "        " & vbCrLf & "    </div>" & vbCrLf & "    "))
         Return htmlForm
     End Function
@@ -480,15 +438,11 @@ Public Class lcinquirydetails_aspx
     Private Sub __BuildControlTree(ByVal __ctrl As lcinquirydetails_aspx)
         __ctrl.Theme = "bank_theme1"
         Me.InitializeCulture()
-        Dim head As Global.System.Web.UI.HtmlControls.HtmlHead
-        Dim htmlForm As Global.System.Web.UI.HtmlControls.HtmlForm
         Dim parser As Global.System.Web.UI.IParserAccessor = __ctrl
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "<!DOCTYPE html PUBLIC ""-//W3C//DTD XHTML 1.0 Transitional//EN"" ""http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd"">" & vbCrLf & "<html xmlns=""http://www.w3.org/1999/xhtml"">" & vbCrLf))
-        head = Me.__BuildControlHead1()
-        parser.AddParsedSubObject(head)
+        parser.AddParsedSubObject(Me.__BuildControlHead1())
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "<body>" & vbCrLf & "    "))
-        htmlForm = Me.__BuildControlform1()
-        parser.AddParsedSubObject(htmlForm)
+        parser.AddParsedSubObject(Me.__BuildControlform1())
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>" & vbCrLf))
     End Sub
 
